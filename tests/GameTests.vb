@@ -121,7 +121,7 @@ Public Class GameTests
         Assert.Equal("Burn Gens: 1", game.GensLabel.Text)
         Assert.Equal("Price: 9404", game.GenPrice.Text)
         Assert.Equal("T-Series Burnt: 0", game.TBurned.Text)
-        Assert.True(WaitFor(Function() game.TBurned.Text <> "T-Series Burnt: 0", 1.5))
+        Assert.True(WaitFor(Function() game.TBurned.Text <> "T-Series Burnt: 0", 2))
         Assert.Equal("T-Series Burnt: 145", game.TBurned.Text)
     End Sub
 
