@@ -54,7 +54,7 @@ Class Form1
         PictureClickable = True
         PictureBox1.Location = P1Position
         If TBurnt >= 2147483647 Then
-            BurnMax = False
+            BurnMax = True
         End If
         If BurnMax = False Then
             TBurnt += BurnVal
@@ -177,10 +177,10 @@ Class Form1
             ' Triples the price: 38 becomes 114, then 342.
             SpeedIncPrice = SpeedIncPrice * 3
             SpeedPrice.Text = "Price: " + SpeedIncPrice.ToString
-            ' The speeds are multiplied by each new modifier in turn, so XSpeed goes from 2 to 4
-            ' at modifier 2, then to 12 at modifier 3.
-            YSpeed = YSpeed * SpeedModifier
-            XSpeed = XSpeed * SpeedModifier
+            ' The speeds are the starting ones times the modifier, so XSpeed is 4 at modifier 2,
+            ' 6 at modifier 3 and 24 at 12, and the picture takes the same path, faster.
+            YSpeed = 1 * SpeedModifier
+            XSpeed = 2 * SpeedModifier
         End If
         ' This check runs after the purchase, so the buy that reaches 12 still triples the price
         ' before the text is replaced.
@@ -259,9 +259,10 @@ Class Form1
 
     Private Sub AddCash_Click(sender As Object, e As EventArgs) Handles AddCash.Click
         Dim Moar As Integer
-        ' Text that is empty or not a number throws FormatException. A value outside the Integer
-        ' range throws when it is narrowed into Moar.
-        Moar = Convert.ToInt64(MoreCash.Text)
+        ' Text that is empty, not a number or outside the Integer range adds nothing.
+        If Integer.TryParse(MoreCash.Text, Moar) = False Then
+            Exit Sub
+        End If
         TBurnt += Moar
 
         TBurned.Text = "T-Series Burnt: " + TBurnt.ToString
@@ -374,11 +375,17 @@ Class Form1
 
     Private Sub AddSpeedVal_Click(sender As Object, e As EventArgs) Handles AddSpeedVal.Click
         Dim toAdd As Integer
-        toAdd = Convert.ToInt64(SpeedIncBox.Text)
+        If Integer.TryParse(SpeedIncBox.Text, toAdd) = False Then
+            Exit Sub
+        End If
         Dim CanMod As Boolean = False
         If toAdd + SpeedModifier > 12 Then
             MsgBox("You can have max 12 modifiers!", vbOKOnly, "Too much!")
             ' Setting CanMod to True here blocks the change below.
+            CanMod = True
+        End If
+        ' PictureBox1_Click divides by the modifier, so it stays at least 1.
+        If toAdd + SpeedModifier < 1 Then
             CanMod = True
         End If
 
@@ -398,7 +405,9 @@ Class Form1
 
     Private Sub AddBurnVal_Click(sender As Object, e As EventArgs) Handles AddBurnVal.Click
         Dim toadd As Integer
-        toadd = Convert.ToInt64(BurnValBox.Text)
+        If Integer.TryParse(BurnValBox.Text, toadd) = False Then
+            Exit Sub
+        End If
         Dim CanMod As Boolean = False
 
         If CanMod = False Then

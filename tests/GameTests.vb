@@ -107,11 +107,20 @@ Public Class GameTests
 
     <Fact>
     Public Sub BuySpeed()
-        ShopWith(40)
+        ShopWith(3365776)
         game.IncreaseSpeed.PerformClick()
         Assert.Equal("Speed Modifier: 2", game.SpeedValue.Text)
         Assert.Equal("Price: 114", game.SpeedPrice.Text)
-        Assert.Equal("T-Series Burnt: 2", game.TBurned.Text)
+        Assert.Equal("T-Series Burnt: 3365738", game.TBurned.Text)
+        For buy = 3 To 12
+            game.IncreaseSpeed.PerformClick()
+        Next
+        Assert.Equal("Speed Modifier: 12", game.SpeedValue.Text)
+        Assert.Equal("MAXED", game.SpeedPrice.Text)
+        game.BackButton.PerformClick()
+        Click(game.PictureBox1) ' burns at full speed
+        Assert.True(WaitFor(Function() game.TBurned.Text <> "T-Series Burnt: 2"))
+        Assert.Equal("T-Series Burnt: 3", game.TBurned.Text)
     End Sub
 
     <Fact>
@@ -153,6 +162,11 @@ Public Class GameTests
         game.MoreCash.Text = "500"
         game.AddCash.PerformClick()
         Assert.Equal("T-Series Burnt: 500", game.TBurned.Text)
+        For Each wrong In {"", "five", "3000000000"}
+            game.MoreCash.Text = wrong
+            game.AddCash.PerformClick()
+            Assert.Equal("T-Series Burnt: 500", game.TBurned.Text)
+        Next
     End Sub
 
     <Fact>
@@ -166,6 +180,9 @@ Public Class GameTests
         game.AddBurnVal.PerformClick()
         Assert.Equal("Burn Value: 2147483647", game.BurnValue.Text)
         Assert.Equal("MODDED", game.BurnPrice.Text)
+        game.BurnValBox.Text = ""
+        game.AddBurnVal.PerformClick()
+        Assert.Equal("Burn Value: 2147483647", game.BurnValue.Text)
     End Sub
 
     <Fact>
@@ -176,6 +193,9 @@ Public Class GameTests
         Assert.Equal("Speed Modifier: 4", game.SpeedValue.Text)
         game.SpeedIncBox.Text = "9"
         Assert.Equal("Too much!", MessageBoxCaption(game.AddSpeedVal))
+        Assert.Equal("Speed Modifier: 4", game.SpeedValue.Text)
+        game.SpeedIncBox.Text = ""
+        game.AddSpeedVal.PerformClick()
         Assert.Equal("Speed Modifier: 4", game.SpeedValue.Text)
     End Sub
 
