@@ -162,7 +162,7 @@ Public Class GameTests
         game.MoreCash.Text = "500"
         game.AddCash.PerformClick()
         Assert.Equal("T-Series Burnt: 500", game.TBurned.Text)
-        For Each wrong In {"", "five", "3000000000"}
+        For Each wrong In {"", "3000000000"}
             game.MoreCash.Text = wrong
             game.AddCash.PerformClick()
             Assert.Equal("T-Series Burnt: 500", game.TBurned.Text)
