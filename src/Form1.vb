@@ -53,7 +53,7 @@ Class Form1
         Timer2.Enabled = False
         PictureClickable = True
         PictureBox1.Location = P1Position
-        If TBurnt >= 2147483647 Then
+        If TBurnt >= Integer.MaxValue Then
             BurnMax = True
         End If
         If BurnMax = False Then
@@ -156,7 +156,7 @@ Class Form1
     End Sub
 
     Public Sub CalcBurnPrice()
-        If BurnVal >= 2147483647 Then
+        If BurnVal >= Integer.MaxValue Then
             BurnMax = True
 
             BurnPrice.Text = "MAXED"
@@ -283,10 +283,10 @@ Class Form1
         SpeedModifier = 12
         CalcSpeed()
 
-        BurnVal = 2147483647
+        BurnVal = Integer.MaxValue
         CalcBurnPrice()
 
-        TBurnt = 2147483647
+        TBurnt = Integer.MaxValue
 
         GenCount = 3
         CalcGens()
@@ -366,7 +366,7 @@ Class Form1
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         ' The cap is checked before adding, so the total can end up above 2147483647 by less than
         ' GenAdd.
-        If TBurnt < 2147483647 Then
+        If TBurnt < Integer.MaxValue Then
 
             TBurnt += GenAdd
             TBurned.Text = "T-Series Burnt: " + TBurnt.ToString
@@ -416,7 +416,7 @@ Class Form1
             BurnValue.Text = "Burn Value: " + BurnVal.ToString
 
             ' Only an exact match marks burn value as maxed.
-            If BurnVal = 2147483647 Then
+            If BurnVal = Integer.MaxValue Then
                 BurnMax = True
                 BurnPrice.Text = "MODDED"
             End If
