@@ -306,26 +306,17 @@ Class Form1
     End Sub
 
     Private Sub WBurn_Click(sender As Object, e As EventArgs) Handles WBurn.Click
-        Dim strMessage As String
-
-        strMessage = "Burn modifier: Increases how much you get from burning T-Series!"
-        MsgBox(strMessage, vbOKOnly, "???")
+        MsgBox("Burn modifier: Increases how much you get from burning T-Series!", vbOKOnly, "???")
 
     End Sub
 
     Private Sub WSpeed_Click(sender As Object, e As EventArgs) Handles WSpeed.Click
-        Dim strMessage As String
-
-        strMessage = "Speed modifier: Increases how fast you can burn T-Series!"
-        MsgBox(strMessage, vbOKOnly, "???")
+        MsgBox("Speed modifier: Increases how fast you can burn T-Series!", vbOKOnly, "???")
 
     End Sub
 
     Private Sub WGens_Click(sender As Object, e As EventArgs) Handles WGens.Click
-        Dim strMessage As String
-
-        strMessage = "Buy a generator To generate burns every second! The more you have faster you get!"
-        MsgBox(strMessage, vbOKOnly, "???")
+        MsgBox("Buy a generator To generate burns every second! The more you have faster you get!", vbOKOnly, "???")
     End Sub
 
     Sub CalcGens()
