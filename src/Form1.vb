@@ -399,19 +399,14 @@ Class Form1
         If Integer.TryParse(BurnValBox.Text, toadd) = False Then
             Exit Sub
         End If
-        Dim CanMod As Boolean = False
+        BurnVal += toadd
+        TBurned.Text = "T-Series Burnt: " + TBurnt.ToString
+        BurnValue.Text = "Burn Value: " + BurnVal.ToString
 
-        If CanMod = False Then
-            BurnVal += toadd
-            TBurned.Text = "T-Series Burnt: " + TBurnt.ToString
-            BurnValue.Text = "Burn Value: " + BurnVal.ToString
-
-            ' Only an exact match marks burn value as maxed.
-            If BurnVal = Integer.MaxValue Then
-                BurnMax = True
-                BurnPrice.Text = "MODDED"
-            End If
-
+        ' Only an exact match marks burn value as maxed.
+        If BurnVal = Integer.MaxValue Then
+            BurnMax = True
+            BurnPrice.Text = "MODDED"
         End If
     End Sub
 End Class
